@@ -38,7 +38,7 @@ Public Class Form1
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
-        System.Diagnostics.Process.Start("https://drive.google.com/file/d/1DuMSVoeF0xHAp9k_Xq-rY-dqbrMd4_J0/view?usp=sharing://www.youtube.com")
+        System.Diagnostics.Process.Start("https://drive.google.com/file/d/1DuMSVoeF0xHAp9k_Xq-rY-dqbrMd4_J0/view?usp=sharing")
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
@@ -103,7 +103,7 @@ Public Class Form1
     End Sub
 
     Private Sub LinkLabel20_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel20.LinkClicked
-        System.Diagnostics.Process.Start("https://drive.google.com/file/d/19OAZu7BBrYyLzuM3VyimrrofGnZ-Yg3F/view?usp=sharinghttps://www.youtube.com/c/evbetra")
+        System.Diagnostics.Process.Start("https://drive.google.com/file/d/19OAZu7BBrYyLzuM3VyimrrofGnZ-Yg3F/view?usp=sharing")
     End Sub
 
     Private Sub LinkLabel21_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel21.LinkClicked
@@ -119,7 +119,7 @@ Public Class Form1
     End Sub
 
     Private Sub LinkLabel24_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel24.LinkClicked
-        System.Diagnostics.Process.Start("https://drive.google.com/file/d/1cksURtiqXWb5OrUdAvzVATpGhGED_hjl/view?usp=sharing://www.youtube.com/c/evbetra")
+        System.Diagnostics.Process.Start("https://drive.google.com/file/d/1cksURtiqXWb5OrUdAvzVATpGhGED_hjl/view?usp=sharing")
     End Sub
 
     Private Sub LinkLabel25_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel25.LinkClicked
@@ -163,7 +163,7 @@ Public Class Form1
     End Sub
 
     Private Sub LinkLabel35_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel35.LinkClicked
-        System.Diagnostics.Process.Start("https://drive.google.com/file/d/1T0GUlV0Ig2JpuNNMu8LkPlWvGfGWyuWU/view?usp=sharing://www.youtube.com/c/evbetra")
+        System.Diagnostics.Process.Start("https://drive.google.com/file/d/1T0GUlV0Ig2JpuNNMu8LkPlWvGfGWyuWU/view?usp=sharing")
     End Sub
 
     Private Sub LinkLabel36_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel36.LinkClicked

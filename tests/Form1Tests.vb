@@ -41,6 +41,7 @@ Public Class Form1Tests
     <InlineData("LinkLabel42", "https://drive.google.com/file/d/1qXlYCno5uD80OvAa1vL_T5JJxn0OQP8U/view?usp=sharing")>
     <InlineData("LinkLabel65", "https://drive.google.com/file/d/1NloTzOoV0BVRtUXoAAI1O-jeV_wqzK_9/view?usp=sharing")>
     <InlineData("LinkLabel38", "https://drive.google.com/file/d/13xOWt8hwwnM-nsNMYT1omwt-hKFR_K8Q/view?usp=sharing")>
+    <InlineData("LinkLabel20", "https://drive.google.com/file/d/19OAZu7BBrYyLzuM3VyimrrofGnZ-Yg3F/view?usp=sharing")>
     <InlineData("LinkLabel19", "https://www.youtube.com/c/evbetra")>
     Public Sub ClickHandsItsOwnAddressToProcessStart(name As String, address As String)
         Dim folder = NewFolder()
